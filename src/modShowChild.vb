@@ -11,7 +11,6 @@ Module modShowChild
         frmMain.NavBarTools.Hide()
         frmMain.Show()
         frmMain.Focus()
-        FormName.Show()
         ' Window captions must match these strings exactly, otherwise no flag is set.
         Select Case FormName.Text
             Case "Solving Equation"
@@ -35,6 +34,9 @@ Module modShowChild
             Case "Fermat Number"
                 FormChild(10) = 1
         End Select
+        ' Shown once flagged, so that the clock's tick during a dialog that the tool's Load opens
+        ' does not bring the side menu back over it.
+        FormName.Show()
     End Sub
     Public Sub FindChild()
         ' InStr gives 0 when not found. Joining two results gives text like "00" or "03", which

@@ -29,8 +29,39 @@ Namespace DevExpress.XtraBars.Ribbon
     Public Class RibbonForm
         Inherits Form
 
+        Private loaded As Boolean
+
         Public Property Ribbon As RibbonControl
         Public Property StatusBar As RibbonStatusBar
+
+        ''' <summary>
+        ''' Load is raised once, before the form's window is made. Mono would raise it while it maps
+        ''' the window, and an MdiParent set in Load then makes the window again: Load is raised a
+        ''' second time, or the program hangs when another child is open.
+        ''' </summary>
+        Protected Overrides Sub SetVisibleCore(ByVal value As Boolean)
+            If value AndAlso Not loaded AndAlso Not IsHandleCreated Then OnLoad(EventArgs.Empty)
+            MyBase.SetVisibleCore(value)
+        End Sub
+
+        ''' <summary>
+        ''' A form keeps the sizes that its designer gives: Mono's scaling to its own font size
+        ''' shrinks the controls in the designers' table cells to a few pixels.
+        ''' </summary>
+        Protected Overrides ReadOnly Property ScaleChildren As Boolean
+            Get
+                Return False
+            End Get
+        End Property
+
+        Protected Overrides Sub ScaleControl(ByVal factor As SizeF, ByVal specified As BoundsSpecified)
+        End Sub
+
+        Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+            If loaded Then Return
+            loaded = True
+            MyBase.OnLoad(e)
+        End Sub
     End Class
 
     Public Class RibbonQuickAccessToolbar

@@ -147,6 +147,7 @@ Namespace DevExpress.XtraBars
 
         Private _editValue As Object
         Private ReadOnly editors As New List(Of Control)
+        Private laidOut As Boolean
 
         Public Event EditValueChanged(ByVal sender As Object, ByVal e As EventArgs)
 
@@ -163,7 +164,8 @@ Namespace DevExpress.XtraBars
                 For Each editor In editors
                     ShowValue(editor)
                 Next
-                RaiseEvent EditValueChanged(Me, EventArgs.Empty)
+                ' The values that the designer sets before the ribbon is laid out are no changes.
+                If laidOut Then RaiseEvent EditValueChanged(Me, EventArgs.Empty)
             End Set
         End Property
 
@@ -178,6 +180,7 @@ Namespace DevExpress.XtraBars
         End Sub
 
         Friend Overrides Function CreateLinkControl() As Control
+            laidOut = True
             If TypeOf Edit Is RepositoryItemColorEdit Then Return MyBase.CreateLinkControl()
             Dim editor As Control
             If TypeOf Edit Is RepositoryItemProgressBar Then

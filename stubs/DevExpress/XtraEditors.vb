@@ -217,15 +217,35 @@ Namespace DevExpress.XtraEditors.DXErrorProvider
         Warning
     End Enum
 
-    ''' <summary>An error provider: the text given to SetError shows beside the control.</summary>
+    ''' <summary>
+    ''' Shows the text given to SetError beside the control, as its tooltip. It adds no icon control:
+    ''' Mono's error provider does, and that icon takes a cell of the designers' table layouts.
+    ''' </summary>
     Public Class DXErrorProvider
-        Inherits ErrorProvider
+        Inherits Component
+        Implements ISupportInitialize
+
+        Private ReadOnly tips As New ToolTip
 
         Public Sub New(ByVal container As IContainer)
-            MyBase.New(container)
+        End Sub
+
+        Public Property ContainerControl As ContainerControl
+
+        Public Sub SetError(ByVal control As Control, ByVal text As String)
+            tips.SetToolTip(control, text)
         End Sub
 
         Public Sub SetErrorType(ByVal control As Control, ByVal type As ErrorType)
+        End Sub
+
+        Public Sub SetIconAlignment(ByVal control As Control, ByVal alignment As ErrorIconAlignment)
+        End Sub
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
     End Class
 End Namespace

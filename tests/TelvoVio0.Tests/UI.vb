@@ -1,5 +1,8 @@
 Imports System.Collections.Concurrent
+Imports System.Reflection
 Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
 ''' Runs test code on one thread, as the program runs on its one UI thread: the program's default
@@ -34,5 +37,68 @@ Module UI
             done.Wait()
         End Using
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
+    End Sub
+
+    ''' <summary>The program's default form instances on the UI thread, as its code names them.</summary>
+    Public ReadOnly Property Forms As Global.TelvoVio._0.My.MyProject.MyForms
+        Get
+            Return Global.TelvoVio._0.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>The main window, shown as at the start.</summary>
+    Public Function Main() As frmMain
+        If Not Forms.frmMain.Visible Then Forms.frmMain.Show()
+        Return Forms.frmMain
+    End Function
+
+    ''' <summary>The first control of type T below root whose text is the one given.</summary>
+    Public Function Find(Of T As Control)(ByVal root As Control, ByVal text As String) As T
+        For Each child As Control In root.Controls
+            If TypeOf child Is T AndAlso child.Text = text Then Return DirectCast(child, T)
+            Dim found = Find(Of T)(child, text)
+            If found IsNot Nothing Then Return found
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>Clicks the button showing that text below root, first selecting the tab that holds it.</summary>
+    Public Sub Click(ByVal root As Control, ByVal text As String)
+        Dim button = Find(Of Button)(root, text)
+        Assert.True(button IsNot Nothing, "no button " & text)
+        Dim tab = TryCast(button.Parent, Control)
+        While tab IsNot Nothing AndAlso TypeOf tab IsNot TabPage
+            tab = tab.Parent
+        End While
+        If tab IsNot Nothing Then DirectCast(tab.Parent, TabControl).SelectedTab = DirectCast(tab, TabPage)
+        button.PerformClick()
+    End Sub
+
+    ''' <summary>Clicks the link showing that text below root.</summary>
+    Public Sub ClickLink(ByVal root As Control, ByVal text As String)
+        Dim label = Find(Of LinkLabel)(root, text)
+        Assert.True(label IsNot Nothing, "no link " & text)
+        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance) _
+            .Invoke(label, {New LinkLabelLinkClickedEventArgs(label.Links(0))})
+    End Sub
+
+    ''' <summary>Lets the message loop run, so that timers tick, for the time given.</summary>
+    Public Sub Pump(ByVal milliseconds As Integer)
+        Dim until = DateTime.Now.AddMilliseconds(milliseconds)
+        While DateTime.Now < until
+            Application.DoEvents()
+            Thread.Sleep(10)
+        End While
+    End Sub
+
+    ''' <summary>The next time the dialog is shown, runs answer inside its modal loop.</summary>
+    Public Sub WhenShown(ByVal dialog As Form, ByVal answer As Action)
+        Dim handler As EventHandler = Nothing
+        handler = Sub()
+                      If Not dialog.Visible Then Return
+                      RemoveHandler dialog.VisibleChanged, handler
+                      dialog.BeginInvoke(answer)
+                  End Sub
+        AddHandler dialog.VisibleChanged, handler
     End Sub
 End Module
