@@ -52,6 +52,17 @@ Module UI
         Return Forms.frmMain
     End Function
 
+    ''' <summary>Opens a tool from its ribbon button, as the program does, runs the test on it, then closes it.</summary>
+    Public Sub WithTool(Of T As Form)(ByVal caption As String, ByVal test As Action(Of T))
+        Click(Main().RibbonControl, caption)
+        Dim tool = DirectCast(Main().MdiChildren.Single(), T)
+        Try
+            test(tool)
+        Finally
+            tool.Close()
+        End Try
+    End Sub
+
     ''' <summary>The first control of type T below root whose text is the one given.</summary>
     Public Function Find(Of T As Control)(ByVal root As Control, ByVal text As String) As T
         For Each child As Control In root.Controls
