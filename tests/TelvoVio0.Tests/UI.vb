@@ -102,14 +102,18 @@ Module UI
         End While
     End Sub
 
-    ''' <summary>The next time the dialog is shown, runs answer inside its modal loop.</summary>
+    Private ReadOnly answers As New Dictionary(Of Form, Action)
+
+    ''' <summary>The next time the dialog is shown, runs answer inside its modal loop; a later call replaces an answer not yet given.</summary>
     Public Sub WhenShown(ByVal dialog As Form, ByVal answer As Action)
-        Dim handler As EventHandler = Nothing
-        handler = Sub()
-                      If Not dialog.Visible Then Return
-                      RemoveHandler dialog.VisibleChanged, handler
-                      dialog.BeginInvoke(answer)
-                  End Sub
-        AddHandler dialog.VisibleChanged, handler
+        If Not answers.ContainsKey(dialog) Then
+            AddHandler dialog.VisibleChanged, Sub()
+                                                  Dim pending = answers(dialog)
+                                                  If Not dialog.Visible OrElse pending Is Nothing Then Return
+                                                  answers(dialog) = Nothing
+                                                  dialog.BeginInvoke(pending)
+                                              End Sub
+        End If
+        answers(dialog) = answer
     End Sub
 End Module
