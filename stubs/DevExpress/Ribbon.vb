@@ -253,16 +253,24 @@ Namespace DevExpress.XtraBars.Ribbon
 
         Private Function CreatePopup() As Form
             Dim form As New Form With {.FormBorderStyle = FormBorderStyle.FixedToolWindow, .StartPosition = FormStartPosition.Manual,
-                                       .ShowInTaskbar = False, .TopMost = True, .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink}
-            Dim links As New FlowLayoutPanel With {.Dock = DockStyle.Left, .AutoSize = True, .FlowDirection = FlowDirection.TopDown, .WrapContents = False}
+                                       .ShowInTaskbar = False, .TopMost = True}
+            Dim links As New FlowLayoutPanel With {.AutoSize = True, .FlowDirection = FlowDirection.TopDown, .WrapContents = False}
             For Each item In ItemLinks
                 Dim link = item.CreateLinkControl()
                 AddHandler link.Click, Sub() HidePopup()
                 links.Controls.Add(link)
             Next
-            If ShowRightPane AndAlso RightPaneControlContainer IsNot Nothing Then ShowPane(form, RightPaneControlContainer, DockStyle.Fill)
             form.Controls.Add(links)
-            If BottomPaneControlContainer IsNot Nothing Then ShowPane(form, BottomPaneControlContainer, DockStyle.Bottom)
+            Dim size = links.PreferredSize
+            If ShowRightPane AndAlso RightPaneControlContainer IsNot Nothing Then
+                ShowPane(form, RightPaneControlContainer, New Point(size.Width, 0))
+                size = New Size(size.Width + RightPaneControlContainer.Width, Math.Max(size.Height, RightPaneControlContainer.Height))
+            End If
+            If BottomPaneControlContainer IsNot Nothing Then
+                ShowPane(form, BottomPaneControlContainer, New Point(Math.Max(0, size.Width - BottomPaneControlContainer.Width), size.Height))
+                size = New Size(Math.Max(size.Width, BottomPaneControlContainer.Width), size.Height + BottomPaneControlContainer.Height)
+            End If
+            form.ClientSize = size
             AddHandler form.FormClosing, Sub(sender, e)
                                              e.Cancel = e.CloseReason = CloseReason.UserClosing
                                              form.Hide()
@@ -270,11 +278,9 @@ Namespace DevExpress.XtraBars.Ribbon
             Return form
         End Function
 
-        Private Shared Sub ShowPane(ByVal form As Form, ByVal pane As PopupControlContainer, ByVal dock As DockStyle)
-            Dim size = pane.Size
+        Private Shared Sub ShowPane(ByVal form As Form, ByVal pane As PopupControlContainer, ByVal location As Point)
             form.Controls.Add(pane)
-            pane.MinimumSize = size
-            pane.Dock = dock
+            pane.Location = location
             pane.Visible = True
         End Sub
     End Class
