@@ -242,7 +242,10 @@ Namespace DevExpress.XtraBars.Ribbon
 
         Public Sub ShowPopup(ByVal location As Point)
             If popup Is Nothing Then popup = CreatePopup()
-            popup.Location = location
+            ' Kept on the screen, as a popup menu is: it opens above the point when there is no room below.
+            Dim screen = System.Windows.Forms.Screen.FromPoint(location).WorkingArea
+            If location.Y + popup.Height > screen.Bottom Then location.Y -= popup.Height
+            popup.Location = New Point(Math.Max(screen.Left, Math.Min(location.X, screen.Right - popup.Width)), Math.Max(screen.Top, location.Y))
             popup.Show()
             popup.Activate()
         End Sub
