@@ -136,7 +136,7 @@ Namespace DevExpress.XtraBars.Ribbon
             If Pages.Count > 0 Then
                 For Each page In Pages
                     Dim tab As New TabPage(page.Text)
-                    Dim groups As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .WrapContents = False}
+                    Dim groups As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .WrapContents = False, .AutoScroll = True}
                     For Each group In page.Groups
                         Dim box As New GroupBox With {.Text = group.Text, .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink}
                         Dim links As New FlowLayoutPanel With {.Location = New Point(3, 16), .AutoSize = True, .WrapContents = False}

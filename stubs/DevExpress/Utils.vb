@@ -1,11 +1,10 @@
-' Stand-in for DevExpress.Utils and DevExpress.LookAndFeel: the look settings that the program's
-' designers set, applied where WinForms has the same.
+' Stand-in for DevExpress.Utils: the look settings that the program's designers set, applied
+' where WinForms has the same.
 Namespace DevExpress.Utils
 
     Public Enum DefaultBoolean
         [Default]
         [True]
-        [False]
     End Enum
 
     ''' <summary>Font and colours of a control; each value set is passed on to the control it belongs to.</summary>

@@ -7,17 +7,10 @@ Namespace DevExpress.XtraBars
 
     Public Class ItemClickEventArgs
         Inherits EventArgs
-
-        Public Sub New(ByVal item As BarItem)
-            Me.Item = item
-        End Sub
-
-        Public ReadOnly Property Item As BarItem
     End Class
 
     Public Enum BarItemLinkAlignment
         [Default]
-        Left
         Right
     End Enum
 
@@ -84,7 +77,7 @@ Namespace DevExpress.XtraBars
         End Property
 
         Friend Sub OnItemClick()
-            RaiseEvent ItemClick(Me, New ItemClickEventArgs(Me))
+            RaiseEvent ItemClick(Me, New ItemClickEventArgs)
         End Sub
 
         ''' <summary>A button that shows the caption and glyph and raises ItemClick.</summary>

@@ -11,12 +11,6 @@ Namespace DevExpress.XtraNavBar
 
     Public Class NavBarLinkEventArgs
         Inherits EventArgs
-
-        Public Sub New(ByVal link As NavBarItemLink)
-            Me.Link = link
-        End Sub
-
-        Public ReadOnly Property Link As NavBarItemLink
     End Class
 
     Public Class NavBarItem
@@ -28,8 +22,8 @@ Namespace DevExpress.XtraNavBar
         Public Property Name As String
         Public Property SmallImage As Image
 
-        Friend Sub OnLinkClicked(ByVal link As NavBarItemLink)
-            RaiseEvent LinkClicked(Me, New NavBarLinkEventArgs(link))
+        Friend Sub OnLinkClicked()
+            RaiseEvent LinkClicked(Me, New NavBarLinkEventArgs)
         End Sub
     End Class
 
@@ -77,7 +71,7 @@ Namespace DevExpress.XtraNavBar
                 For Each link In group.ItemLinks
                     Dim shown = link
                     Dim label As New LinkLabel With {.Text = link.Item.Caption, .AutoSize = True, .Margin = New Padding(20, 3, 3, 3)}
-                    AddHandler label.LinkClicked, Sub() shown.Item.OnLinkClicked(shown)
+                    AddHandler label.LinkClicked, Sub() shown.Item.OnLinkClicked()
                     lines.Controls.Add(label)
                 Next
             Next
