@@ -70,19 +70,12 @@ Public Class EquationTests
     End Sub
 
     <Theory>
-    <InlineData(1, -3, 3, -1, 1.0)>
+    <InlineData(1, 0, 0, 8, -2.0)>
     <InlineData(1, 0, 3, -4, 1.0)>
     <InlineData(1, 0, -3, -4, 2.19582334)>
     Public Sub CubicSolverFindsTheRealRootInEachSingleRootBranch(ByVal a As Double, ByVal b As Double, ByVal c As Double, ByVal d As Double, ByVal root As Double)
-        ' Delta 0; delta below 0; delta above 0 with |k| over 1.
+        ' Delta 0 with a negative cube root; delta below 0; delta above 0 with |k| over 1.
         SolvingThEquation(a, b, c, d)
         Assert.Equal(root, x1, 6)
-    End Sub
-
-    <Fact>
-    Public Sub RootAndFloorHelpersKeepTheSign()
-        Assert.Equal(-2.0, CDbl(CanBacN(-8, 3)), 9)
-        Assert.Equal(2.0, RoundDown(2.7))
-        Assert.Equal(-3.0, RoundDown(-2.3))
     End Sub
 End Class

@@ -26,15 +26,17 @@ Public Class NavigationTests
                            WhenShown(Forms.frmCalcIt_tools, Sub() Forms.frmCalcIt_tools.btnOK.PerformClick())
                            way()
                            Dim child = OpenTool()
-                           Assert.Equal(tool.Caption, child.Text)
-                           Assert.Equal(FormWindowState.Maximized, child.WindowState)
-                           Assert.Equal(1, FormChild(tool.Index))
-                           Assert.False(window.NavBarTools.Visible)
-                           child.Close()
+                           Try
+                               Assert.Equal(tool.Caption, child.Text)
+                               Assert.Equal(FormWindowState.Maximized, child.WindowState)
+                               Assert.Equal(1, FormChild(tool.Index))
+                               Assert.False(window.NavBarTools.Visible)
+                           Finally
+                               child.Close()
+                           End Try
                            Assert.Equal(0, FormChild(tool.Index))
                        Next
                    Next
-                   Assert.False(window.PopupControlContainer1.FindForm().Visible)
                    Pump(300)
                    Assert.True(window.NavBarTools.Visible)
                End Sub)

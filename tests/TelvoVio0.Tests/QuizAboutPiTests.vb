@@ -43,6 +43,28 @@ Public Class QuizAboutPiTests
     End Sub
 
     <Fact>
+    Public Sub VisitOurWebsiteHandsTheSiteToTheBrowser()
+        ' A browser first on PATH that writes down the address it is given.
+        Dim folder = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName
+        Dim opened = IO.Path.Combine(folder, "opened")
+        IO.File.WriteAllText(IO.Path.Combine(folder, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" > '" & opened & ".part' && mv '" & opened & ".part' '" & opened & "'" & vbLf)
+        System.Diagnostics.Process.Start("chmod", "+x " & IO.Path.Combine(folder, "xdg-open")).WaitForExit()
+        Dim path = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", folder & IO.Path.PathSeparator & path)
+        Try
+            UI.Run(Sub() Click(Main().RibbonControl, "Visit our Website!"))
+            Dim until = DateTime.Now.AddSeconds(10)
+            While Not IO.File.Exists(opened) AndAlso DateTime.Now < until
+                Threading.Thread.Sleep(50)
+            End While
+            Assert.Equal("http://www.sample-site.example", IO.File.ReadAllText(opened).Trim())
+        Finally
+            Environment.SetEnvironmentVariable("PATH", path)
+            IO.Directory.Delete(folder, True)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub PiEstimateComesFromTheDraws()
         UI.Run(Sub() WithTool(Of frmPI)("Calculate π using Probability",
             Sub(tool)
