@@ -18,12 +18,16 @@ Public Class frmFactorial
                 stepValue = frmMain.prcsTool.Width / Num
                 product = 1
                 i = 1
+                ' The button is off while the loop runs, so a click during DoEvents cannot start it
+                ' again on the same fields.
+                btnFac.Enabled = False
                 For i = 1 To Num
                     product *= i
                     frmMain.prcsTool.EditValue += stepValue
                     ' Lets the progress bar repaint while the loop runs.
                     Application.DoEvents()
                 Next i
+                btnFac.Enabled = True
                 Application.DoEvents()
 
                 lbResult.Text = product.ToString
@@ -97,7 +101,6 @@ Public Class frmFactorial
 
     Private Sub btnFont_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnFont.ItemClick
         On Error Resume Next
-        FontDialogFormat.ShowDialog()
-        lbResult.Font = FontDialogFormat.Font
+        If FontDialogFormat.ShowDialog() = DialogResult.OK Then lbResult.Font = FontDialogFormat.Font
     End Sub
 End Class

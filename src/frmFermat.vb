@@ -97,8 +97,7 @@ Public Class frmFermat
     Dim FontDialogFormat As New FontDialog
     Private Sub btnFont_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnFont.ItemClick
         On Error Resume Next
-        ' The dialog result is not checked, so Cancel reapplies the dialog's current Font.
-        FontDialogFormat.ShowDialog()
-        txtResult.Font = FontDialogFormat.Font
+        ' Only OK applies the chosen font; Cancel keeps the result's font.
+        If FontDialogFormat.ShowDialog() = DialogResult.OK Then txtResult.Font = FontDialogFormat.Font
     End Sub
 End Class

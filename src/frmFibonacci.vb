@@ -39,6 +39,8 @@ Public Class frmFibonacci
                 'Thiet lap gia tri khoi tao
                 frmMain.prcsTool.EditValue = 0
                 If n > 2 Then
+                    ' Off until the Finally, so a click during DoEvents cannot reset i, n and f.
+                    btnFib.Enabled = False
                     ' Only reached with n > 2, so i counts up from 2 and meets n exactly.
                     Do
                         i = i + 1
@@ -67,6 +69,7 @@ Public Class frmFibonacci
         Finally
             ' Runs on success and on error, so the bar never stays part-filled.
             frmMain.prcsTool.EditValue = 0
+            btnFib.Enabled = True
         End Try
     End Sub
 
@@ -128,9 +131,8 @@ Public Class frmFibonacci
     Private Sub btnFont_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnFont.ItemClick
         'Loi gioi han
         On Error Resume Next
-        FontDialogFormat.ShowDialog()
         'Doi phong chu
-        lbFibResult.Font = FontDialogFormat.Font
+        If FontDialogFormat.ShowDialog() = DialogResult.OK Then lbFibResult.Font = FontDialogFormat.Font
     End Sub
 
 End Class

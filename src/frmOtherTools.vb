@@ -43,11 +43,15 @@ Public Class frmOtherTools
     Private Sub btnPrimes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrimes.Click
         Try
             ' Unlike the other tabs, nothing is checked for positivity first; any exception from
-            ' ThuaSoNguyenTo shows the generic message.
+            ' ThuaSoNguyenTo shows the generic message. The button is off until the Finally, so a
+            ' click during its DoEvents cannot reset the shared fields that it works on.
+            btnPrimes.Enabled = False
             txtPrimesResult.Text = ThuaSoNguyenTo(txtPrimesInput.Text)
         Catch
             MsgBox("Please check your input again!", 16, "Error")
             Exit Sub
+        Finally
+            btnPrimes.Enabled = True
         End Try
     End Sub
 End Class

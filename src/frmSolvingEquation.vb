@@ -16,9 +16,10 @@ Public Class frmSolvingEquation
             ' instead.
             modMath.SolvingQdEquation(CDbl(txtBac2a.Text), CDbl(txtBac2b.Text), CDbl(txtBac2c.Text))
             ' An empty Nghiem means roots were computed; any other text is shown as the answer.
+            ' With a = 0 only x1 (-c / b) is a root, whatever delta is.
             Select Case modMath.Nghiem
                 Case ""
-                    If modMath.delta <> 0 Then
+                    If modMath.delta <> 0 And CDbl(txtBac2a.Text) <> 0 Then
                         lbBac2Nghiem.Text = "This equation has two real root:  x = " & modMath.x1 & "  or  x = " & modMath.x2
                     Else
                         lbBac2Nghiem.Text = "This equation has one real root:  x = " & modMath.x1

@@ -16,6 +16,9 @@ Public Class frmSolvingEquation_detail
 
         'phần tính toán
         Try
+            ' With a = 0 the Double divisions below give NaN or Infinity instead of throwing, so
+            ' that case is sent to the Catch here.
+            If CDbl(frmSolvingEquation.txtBac2a.Text) = 0 Then Throw New DivideByZeroException()
             'hiện thị giá trị delta
             Label1.Text = "Δ = " & ((frmSolvingEquation.txtBac2b.Text) ^ 2 - 4 * (frmSolvingEquation.txtBac2a.Text) * (frmSolvingEquation.txtBac2c.Text))
 

@@ -51,7 +51,7 @@ Partial Class frmSplash
         Me.lbVersion.Name = "lbVersion"
         Me.lbVersion.Size = New System.Drawing.Size(107, 18)
         Me.lbVersion.TabIndex = 1
-        Me.lbVersion.Text = "Version 4.0.0.0"
+        Me.lbVersion.Text = "Version {0}.{1}"
         '
         'lbCopyright
         '

@@ -17,9 +17,9 @@ Module modSavefile
             ' .doc included, is written as RTF.
             If LCase(Mid(FN, FN.Length - 2, 3)) = "txt" Then
                 Try
-                    Dim Writer = New IO.FileStream(FN, System.IO.FileMode.Create)
-                    RichTxt.SaveFile(Writer, System.Windows.Forms.RichTextBoxStreamType.PlainText)
-                    Writer.Close()
+                    Using Writer = New IO.FileStream(FN, System.IO.FileMode.Create)
+                        RichTxt.SaveFile(Writer, System.Windows.Forms.RichTextBoxStreamType.PlainText)
+                    End Using
                 Catch ex As Exception
                     MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
                 End Try

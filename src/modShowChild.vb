@@ -52,8 +52,8 @@ Module modShowChild
         searchstring(9) = InStr(frmMain.txtToolQuick.EditValue, "random", CompareMethod.Text) & InStr(frmMain.txtToolQuick.EditValue, "generator", CompareMethod.Text)
         searchstring(10) = InStr(frmMain.txtToolQuick.EditValue, "fermat", CompareMethod.Text)
         ' Checked first because a systems query usually also contains "equa". "sys" or "set"
-        ' without "equa" opens nothing and shows no message.
-        If searchstring(1) <> 0 Then
+        ' without "equa" goes on to the other tools, as "Base Number System" does.
+        If searchstring(1) <> 0 And searchstring(2) <> 0 Then
             searchstring(1) = InStr(frmMain.txtToolQuick.EditValue, "equa", CompareMethod.Text)
             If searchstring(1) <> 0 Then
                 frmMain.txtToolQuick.EditValue = ""

@@ -37,10 +37,12 @@ Namespace DevExpress.XtraBars.Ribbon
         ''' <summary>
         ''' Load is raised once, before the form's window is made. Mono would raise it while it maps
         ''' the window, and an MdiParent set in Load then makes the window again: Load is raised a
-        ''' second time, or the program hangs when another child is open.
+        ''' second time, or the program hangs when another child is open. A dialog keeps Mono's order
+        ''' and gets Load on each ShowDialog: closed in Load before its window were made, it would
+        ''' be disposed, and ShowDialog would fail on it.
         ''' </summary>
         Protected Overrides Sub SetVisibleCore(ByVal value As Boolean)
-            If value AndAlso Not loaded AndAlso Not IsHandleCreated Then OnLoad(EventArgs.Empty)
+            If value AndAlso Not loaded AndAlso Not IsHandleCreated AndAlso Not Modal Then OnLoad(EventArgs.Empty)
             MyBase.SetVisibleCore(value)
         End Sub
 
@@ -58,7 +60,7 @@ Namespace DevExpress.XtraBars.Ribbon
         End Sub
 
         Protected Overrides Sub OnLoad(ByVal e As EventArgs)
-            If loaded Then Return
+            If loaded AndAlso Not Modal Then Return
             loaded = True
             MyBase.OnLoad(e)
         End Sub

@@ -12,6 +12,10 @@ Public Class EquationTests
                 tool.txtBac2c.Text = "5"
                 tool.btnBac2Solve.PerformClick()
                 Assert.Equal("This equation has no real root", tool.lbBac2Nghiem.Text)
+                tool.txtBac2a.Text = "0"
+                tool.txtBac2c.Text = "4"
+                tool.btnBac2Solve.PerformClick()
+                Assert.Equal("This equation has one real root:  x = -2", tool.lbBac2Nghiem.Text)
             End Sub))
     End Sub
 
@@ -42,19 +46,25 @@ Public Class EquationTests
     Public Sub DetailedSolutionShowsDeltaCaseAndRoots()
         UI.Run(Sub() WithTool(Of frmSolvingEquation)("Solving Equation",
             Sub(tool)
-                tool.txtBac2a.Text = "1"
-                tool.txtBac2b.Text = "-3"
-                tool.txtBac2c.Text = "2"
-                ' The program shows it with ShowDialog; the test shows it modeless.
                 Dim detail = Forms.frmSolvingEquation_detail
-                detail.Show()
-                Assert.Equal("Δ = 1", detail.Label1.Text)
-                Assert.Equal("Because Δ > 0, this equation has two real root:", detail.Label2.Text)
-                Assert.Equal("x  =  2", detail.Label3.Text)
-                Assert.Equal("x  =  1", detail.Label4.Text)
-                Assert.True(detail.Label5.Visible)
-                detail.btnOK.PerformClick()
-                Assert.False(detail.Visible)
+                Dim Show = Function(a As String, b As String, c As String) As String()
+                               tool.txtBac2a.Text = a
+                               tool.txtBac2b.Text = b
+                               tool.txtBac2c.Text = c
+                               Dim shown As String() = Nothing
+                               WhenShown(detail, Sub()
+                                                     shown = {detail.Label1.Text, detail.Label2.Text, detail.Label3.Text, detail.Label4.Text}
+                                                     detail.btnOK.PerformClick()
+                                                 End Sub)
+                               tool.btnBac2Baigiai.PerformClick()
+                               Assert.False(detail.Visible)
+                               Return shown
+                           End Function
+                ' a = 0 is not a quadratic: the input message instead of a solution.
+                Assert.Equal({"Please check your input again!"}, Messages(Sub() Show("0", "2", "4")))
+                Assert.Equal({"Δ = 1", "Because Δ > 0, this equation has two real root:", "x  =  2", "x  =  1"}, Show("1", "-3", "2"))
+                ' Shown again, it solves the equation entered now.
+                Assert.Equal({"Δ = 1", "Because Δ > 0, this equation has two real root:", "x  =  3", "x  =  2"}, Show("1", "-5", "6"))
             End Sub))
     End Sub
 

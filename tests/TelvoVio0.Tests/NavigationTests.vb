@@ -73,6 +73,7 @@ Public Class NavigationTests
     <InlineData("set of equations", "Solving System of Equations")>
     <InlineData("EQUATION", "Solving Equation")>
     <InlineData("base fibonacci", "Base Number System")>
+    <InlineData("Base Number System", "Base Number System")>
     <InlineData("pi", "Calculate π using Probability")>
     <InlineData("quiz", "Calculate It Quickly")>
     Public Sub FindChildTakesTheFirstRuleThatMatches(ByVal query As String, ByVal caption As String)
@@ -86,11 +87,11 @@ Public Class NavigationTests
     End Sub
 
     <Fact>
-    Public Sub SystemWordWithoutEquationOpensNothing()
+    Public Sub UnknownQueryOpensNothingAndSaysSo()
         UI.Run(Sub()
                    Dim window = Main()
                    window.txtToolQuick.EditValue = "system"
-                   FindChild()
+                   Assert.Equal({"Sorry! We don't understand what you mean!"}, Messages(AddressOf FindChild))
                    Assert.Empty(window.MdiChildren)
                    Assert.Equal("system", window.txtToolQuick.EditValue)
                    window.txtToolQuick.EditValue = ""

@@ -17,6 +17,14 @@ Public Class ResultToolsTests
                 tool.txtFac.Text = "0"
                 tool.btnFac.PerformClick()
                 Assert.Equal("1", tool.lbResult.Text)
+                ' A click on 3 while 25! is computed is not taken.
+                tool.txtFac.Text = "25"
+                tool.BeginInvoke(Sub()
+                                     tool.txtFac.Text = "3"
+                                     tool.btnFac.PerformClick()
+                                 End Sub)
+                tool.btnFac.PerformClick()
+                Assert.Equal("15511210043330985984000000", tool.lbResult.Text)
             End Sub))
     End Sub
 

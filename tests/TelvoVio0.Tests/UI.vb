@@ -102,6 +102,22 @@ Module UI
         End While
     End Sub
 
+    ''' <summary>Runs the action, closing each message box that it shows; returns their texts.</summary>
+    Public Function Messages(ByVal action As Action) As List(Of String)
+        Dim texts As New List(Of String)
+        Using timer As New Windows.Forms.Timer With {.Interval = 50}
+            AddHandler timer.Tick, Sub()
+                                       For Each box In Application.OpenForms.OfType(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+                                           texts.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
+                                           box.Close()
+                                       Next
+                                   End Sub
+            timer.Start()
+            action()
+        End Using
+        Return texts
+    End Function
+
     Private ReadOnly answers As New Dictionary(Of Form, Action)
 
     ''' <summary>The next time the dialog is shown, runs answer inside its modal loop; a later call replaces an answer not yet given.</summary>
