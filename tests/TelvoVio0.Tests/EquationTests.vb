@@ -53,7 +53,9 @@ Public Class EquationTests
                                tool.txtBac2c.Text = c
                                Dim shown As String() = Nothing
                                WhenShown(detail, Sub()
-                                                     shown = {detail.Label1.Text, detail.Label2.Text, detail.Label3.Text, detail.Label4.Text}
+                                                     ' Lets Mono finish showing it, so that the bracket's Visible reads as set.
+                                                     Application.DoEvents()
+                                                     shown = {detail.Label1.Text, detail.Label2.Text, detail.Label3.Text, detail.Label4.Text, detail.Label5.Visible.ToString()}
                                                      detail.btnOK.PerformClick()
                                                  End Sub)
                                tool.btnBac2Baigiai.PerformClick()
@@ -62,9 +64,9 @@ Public Class EquationTests
                            End Function
                 ' a = 0 is not a quadratic: the input message instead of a solution.
                 Assert.Equal({"Please check your input again!"}, Messages(Sub() Show("0", "2", "4")))
-                Assert.Equal({"Δ = 1", "Because Δ > 0, this equation has two real root:", "x  =  2", "x  =  1"}, Show("1", "-3", "2"))
+                Assert.Equal({"Δ = 1", "Because Δ > 0, this equation has two real root:", "x  =  2", "x  =  1", "True"}, Show("1", "-3", "2"))
                 ' Shown again, it solves the equation entered now.
-                Assert.Equal({"Δ = 1", "Because Δ > 0, this equation has two real root:", "x  =  3", "x  =  2"}, Show("1", "-5", "6"))
+                Assert.Equal({"Δ = 1", "Because Δ > 0, this equation has two real root:", "x  =  3", "x  =  2", "True"}, Show("1", "-5", "6"))
             End Sub))
     End Sub
 
