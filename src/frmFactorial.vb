@@ -48,7 +48,7 @@ Public Class frmFactorial
 
 
     Private Sub frmFactorial_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        FormChild(8) = False
+        FormChild(8) = 0
     End Sub
 
     Private Sub frmFactorial_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

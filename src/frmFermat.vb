@@ -59,7 +59,7 @@ Public Class frmFermat
 
     Private Sub txtResult_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtResult.TextChanged
         ' The result has no sign or separators, so its length is its digit count: 257 gives 3.
-        lbDigit.Caption = "Digits: " & CStr(txtResult.TextLength)
+        lbDigit.Caption = "Digits: " & txtResult.TextLength
     End Sub
 
     '-------------------------------Cut,Copy Code--------------------------------------------

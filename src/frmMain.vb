@@ -15,7 +15,7 @@ Public Class frmMain
     ''' is shown on every tick.
     ''' </summary>
     Private Sub tmTime_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmTime.Tick
-        lbTime.Caption = TimeString.ToString
+        lbTime.Caption = TimeString
         ' The count starts again from zero on every tick, so it only reflects the current
         ' FormChild values.
         frmCount = 0

@@ -10,9 +10,9 @@ Public Class frmOtherTools
             If txtDivisor1.Text > 0 And txtDivisor2.Text > 0 And txtDivisor3.Text > 0 Then
                 txtDiviResult.Text = UCLNBIG3(txtDivisor1.Text, txtDivisor2.Text, txtDivisor3.Text).ToString
                 Application.DoEvents()
-            Else : MsgBox("Please enter a positive number!", 16, "Error")
+            Else : MsgBox("Please enter a positive number!", MsgBoxStyle.Critical, "Error")
             End If
-        Catch : MsgBox("Please check your input again!", 16, "Error")
+        Catch : MsgBox("Please check your input again!", MsgBoxStyle.Critical, "Error")
             Exit Sub
         End Try
 
@@ -33,9 +33,9 @@ Public Class frmOtherTools
             If txtMulti1.Text > 0 And txtMulti2.Text > 0 And txtMulti3.Text > 0 Then
                 txtMultiResult.Text = BCNNBIG3(txtMulti1.Text, txtMulti2.Text, txtMulti3.Text).ToString
                 Application.DoEvents()
-            Else : MsgBox("Please enter a positive number!", 16, "Error")
+            Else : MsgBox("Please enter a positive number!", MsgBoxStyle.Critical, "Error")
             End If
-        Catch : MsgBox("Please check your input again!", 16, "Error")
+        Catch : MsgBox("Please check your input again!", MsgBoxStyle.Critical, "Error")
             Exit Sub
         End Try
     End Sub
@@ -48,7 +48,7 @@ Public Class frmOtherTools
             btnPrimes.Enabled = False
             txtPrimesResult.Text = ThuaSoNguyenTo(txtPrimesInput.Text)
         Catch
-            MsgBox("Please check your input again!", 16, "Error")
+            MsgBox("Please check your input again!", MsgBoxStyle.Critical, "Error")
             Exit Sub
         Finally
             btnPrimes.Enabled = True

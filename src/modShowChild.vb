@@ -4,8 +4,8 @@ Module modShowChild
     ''' Indices 1..10 map to the tool windows in ShowChild; index 0 is unused. 1 marks a window that
     ''' has been opened.
     ''' </summary>
-    Public FormChild(Convert.ToInt32(FormChildCounter)) As Long '0: ko co- 1: co
-    Private searchstring(Convert.ToInt32(FormChildCounter)) As Object
+    Public FormChild(FormChildCounter) As Long '0: ko co- 1: co
+    Private searchstring(FormChildCounter) As Object
 
     Public Sub ShowChild(ByVal FormName As Form)
         frmMain.NavBarTools.Hide()
