@@ -17,7 +17,6 @@ Public Class frmFactorial
                 ' is not finite, but the loop then never runs and 0! stays 1.
                 stepValue = frmMain.prcsTool.Width / Num
                 product = 1
-                i = 1
                 ' The button is off while the loop runs, so a click during DoEvents cannot start it
                 ' again on the same fields.
                 btnFac.Enabled = False

@@ -1,7 +1,4 @@
 Public Class frmOtherTools
-    Dim thuaso As String
-    Dim int1 As Long
-    Dim i As Long
 
     Private Sub btnDivisor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDivisor.Click
         Try

@@ -180,18 +180,11 @@ Module modMath
     End Function
 
     'BCNN bằng BigInteger
-    Dim a, b, c, d, e As BigInteger
     Public Function BCNNBIG(ByVal a1 As BigInteger, ByVal b1 As BigInteger) As BigInteger
-        a = a1
-        b = b1
-        ' Takes the sign of a * b; two zeros make the divisor zero.
-        Return a * b / UCLNBig(a, b)
+        ' Takes the sign of a1 * b1; two zeros make the divisor zero.
+        Return a1 * b1 / UCLNBig(a1, b1)
     End Function
     Public Function BCNNBIG3(ByVal a1 As BigInteger, ByVal b1 As BigInteger, ByVal c1 As BigInteger) As BigInteger
-        a = a1
-        b = b1
-        c = c1
-        ' a is passed before the inner call reassigns the shared a and b; arguments go by value.
-        Return BCNNBIG(a, BCNNBIG(c, b))
+        Return BCNNBIG(a1, BCNNBIG(c1, b1))
     End Function
 End Module

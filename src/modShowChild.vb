@@ -54,11 +54,8 @@ Module modShowChild
         ' Checked first because a systems query usually also contains "equa". "sys" or "set"
         ' without "equa" goes on to the other tools, as "Base Number System" does.
         If searchstring(1) <> 0 And searchstring(2) <> 0 Then
-            searchstring(1) = InStr(frmMain.txtToolQuick.EditValue, "equa", CompareMethod.Text)
-            If searchstring(1) <> 0 Then
-                frmMain.txtToolQuick.EditValue = ""
-                ShowChild(frmSysofEquations)
-            End If
+            frmMain.txtToolQuick.EditValue = ""
+            ShowChild(frmSysofEquations)
         Else
             If searchstring(2) <> 0 Then
                 frmMain.txtToolQuick.EditValue = ""
